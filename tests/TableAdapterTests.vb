@@ -114,12 +114,15 @@ Public Class TableAdapterTests
     <Fact>
     Public Sub TableExists_OnlyForTablesOfTheDatabase()
         MakeDatabase().Dispose()
-        Using cn As New Data.OleDb.OleDbConnection()
-            cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Seagull_SyainTemp.mdb"
-            cn.Open()
-            Assert.True(M_関数.TableExists(cn, "T_賞与手当名称"))
-            Assert.False(M_関数.TableExists(cn, "T_社員"))
-        End Using
+        ' DataDirectory is set without a trailing separator, and the file may follow the token with or without one.
+        For Each source In {"|DataDirectory|\Seagull_SyainTemp.mdb", "|DataDirectory|Seagull_SyainTemp.mdb"}
+            Using cn As New Data.OleDb.OleDbConnection()
+                cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & source
+                cn.Open()
+                Assert.True(M_関数.TableExists(cn, "T_賞与手当名称"))
+                Assert.False(M_関数.TableExists(cn, "T_社員"))
+            End Using
+        Next
     End Sub
 
 End Class

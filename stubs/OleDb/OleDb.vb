@@ -15,7 +15,7 @@ Namespace System.Data.OleDb
                 Dim source As Object = Nothing
                 If New DbConnectionStringBuilder() With {.ConnectionString = value}.TryGetValue("Data Source", source) Then
                     Dim dataDirectory = If(CStr(AppDomain.CurrentDomain.GetData("DataDirectory")), AppContext.BaseDirectory)
-                    Dim file = CStr(source).Replace("|DataDirectory|", dataDirectory).Replace("\"c, IO.Path.DirectorySeparatorChar)
+                    Dim file = CStr(source).Replace("|DataDirectory|", dataDirectory & "\").Replace("\"c, IO.Path.DirectorySeparatorChar)
                     value = New SqliteConnectionStringBuilder() With {.DataSource = file, .Mode = SqliteOpenMode.ReadWrite}.ToString()
                 End If
                 MyBase.ConnectionString = value
